@@ -204,7 +204,7 @@ Partial Class frmMain
         'frmMain
         '
         Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
-        Me.ClientSize = New System.Drawing.Size(206, 95)
+        Me.ClientSize = New System.Drawing.Size(206, 141)
         Me.Controls.Add(Me.TrackBar1)
         Me.Controls.Add(Me.lblTime)
         Me.Controls.Add(Me.cmdReset)
