@@ -1,9 +1,9 @@
 Public Class frmMain
-    Dim tmr1 As Integer 'tenths of a second
-    Dim a As Integer 'seconds
-    Dim b As Integer 'minutes
-    Dim c As Integer 'hours
-    Dim d As Integer 'days 
+    Dim tenths As Integer 'tenths of a second
+    Dim seconds As Integer
+    Dim minutes As Integer
+    Dim hours As Integer
+    Dim days As Integer
     Dim strS As String
 
     Public Sub New()
@@ -17,10 +17,10 @@ Public Class frmMain
     End Sub
 
     Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        a = 0
-        b = 0
-        c = 0
-        d = 0
+        seconds = 0
+        minutes = 0
+        hours = 0
+        days = 0
         Timer1.Interval = 100
         ' Slider position 0 matches the 100 ms interval set above.
         TrackBar1.Value = 0
@@ -41,21 +41,21 @@ Public Class frmMain
     ''' can roll tenths, seconds and minutes together. Hours keep counting with no limit.
     ''' </summary>
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        tmr1 = tmr1 + 1
-        If tmr1 = 10 Then
-            a = a + 1
-            tmr1 = 0
+        tenths = tenths + 1
+        If tenths = 10 Then
+            seconds = seconds + 1
+            tenths = 0
         End If
-        If a = 60 Then
-            b = b + 1
-            a = 0
+        If seconds = 60 Then
+            minutes = minutes + 1
+            seconds = 0
         End If
-        If b = 60 Then
-            c = c + 1
-            b = 0
+        If minutes = 60 Then
+            hours = hours + 1
+            minutes = 0
         End If
         ' The fields are not zero-padded, so 1 h 5 min 3.7 s shows as 1:5:3:7.
-        lblTime.Text = c & ":" & b & ":" & a & ":" & tmr1
+        lblTime.Text = hours & ":" & minutes & ":" & seconds & ":" & tenths
     End Sub
 
     Private Sub cmdStopt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdStopt.Click
@@ -64,11 +64,11 @@ Public Class frmMain
 
     Private Sub cmdReset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdReset.Click
         Timer1.Enabled = False
-        tmr1 = 0
-        a = 0
-        b = 0
-        c = 0
-        d = 0
+        tenths = 0
+        seconds = 0
+        minutes = 0
+        hours = 0
+        days = 0
         ' Ticks no longer run, so the label has to be cleared here.
         lblTime.Text = "0:0:0:0"
     End Sub
