@@ -4,7 +4,7 @@ Public Class frmMain
     Dim minutes As Integer
     Dim hours As Integer
     Dim days As Integer
-    Dim strS As String
+    Dim strSize As String
 
     Public Sub New()
         MyBase.New()
@@ -29,7 +29,7 @@ Public Class frmMain
         mnuISmall.Checked = True
         ' This must match the designer's small layout and mnuISmall.Checked, or later scale
         ' factors will be wrong.
-        strS = "s"
+        strSize = "s"
     End Sub
 
     Private Sub cmdStart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdStart.Click
@@ -125,42 +125,42 @@ Public Class frmMain
     Private Sub mnuISmall_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuISmall.Click
         ' Scale factors are relative to the current size. Small is 1, medium 2 and large 4, so
         ' large to small uses 0.25. Choosing the current size only resets the font.
-        If strS = "m" Then
+        If strSize = "m" Then
             Me.Scale(New System.Drawing.SizeF(0.5, 0.5))
-        ElseIf strS = "l" Then
+        ElseIf strSize = "l" Then
             Me.Scale(New System.Drawing.SizeF(0.25, 0.25))
         End If
         lblTime.Font = New Font("Microsoft Sans Serif", 22)
         mnuISmall.Checked = True
         mnuILarge.Checked = False
         mnuIMedium.Checked = False
-        strS = "s"
+        strSize = "s"
     End Sub
 
     Private Sub mnuIMedium_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuIMedium.Click
-        If strS = "s" Then
+        If strSize = "s" Then
             Me.Scale(New System.Drawing.SizeF(2, 2))
-        ElseIf strS = "l" Then
+        ElseIf strSize = "l" Then
             Me.Scale(New System.Drawing.SizeF(0.5, 0.5))
         End If
         lblTime.Font = New Font("Microsoft Sans Serif", 60)
         mnuISmall.Checked = False
         mnuILarge.Checked = False
         mnuIMedium.Checked = True
-        strS = "m"
+        strSize = "m"
     End Sub
 
     Private Sub mnuILarge_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuILarge.Click
-        If strS = "s" Then
+        If strSize = "s" Then
             Me.Scale(New System.Drawing.SizeF(4, 4))
-        ElseIf strS = "m" Then
+        ElseIf strSize = "m" Then
             Me.Scale(New System.Drawing.SizeF(2, 2))
         End If
         lblTime.Font = New Font("Microsoft Sans Serif", 120)
         mnuILarge.Checked = True
         mnuIMedium.Checked = False
         mnuISmall.Checked = False
-        strS = "l"
+        strSize = "l"
     End Sub
 
 End Class
