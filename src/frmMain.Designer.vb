@@ -18,7 +18,7 @@ Partial Class frmMain
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     Friend WithEvents cmdStart As System.Windows.Forms.Button
-    Friend WithEvents cmdStopt As System.Windows.Forms.Button
+    Friend WithEvents cmdStop As System.Windows.Forms.Button
     Friend WithEvents cmdReset As System.Windows.Forms.Button
     Friend WithEvents Timer1 As System.Windows.Forms.Timer
     Friend WithEvents MainMenu1 As System.Windows.Forms.MainMenu
@@ -44,7 +44,7 @@ Partial Class frmMain
         Me.components = New System.ComponentModel.Container()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmMain))
         Me.cmdStart = New System.Windows.Forms.Button()
-        Me.cmdStopt = New System.Windows.Forms.Button()
+        Me.cmdStop = New System.Windows.Forms.Button()
         Me.cmdReset = New System.Windows.Forms.Button()
         Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
         Me.MainMenu1 = New System.Windows.Forms.MainMenu(Me.components)
@@ -77,13 +77,13 @@ Partial Class frmMain
         Me.cmdStart.TabIndex = 8
         Me.cmdStart.Text = "Start"
         '
-        'cmdStopt
+        'cmdStop
         '
-        Me.cmdStopt.Location = New System.Drawing.Point(72, 8)
-        Me.cmdStopt.Name = "cmdStopt"
-        Me.cmdStopt.Size = New System.Drawing.Size(56, 23)
-        Me.cmdStopt.TabIndex = 9
-        Me.cmdStopt.Text = "Stop"
+        Me.cmdStop.Location = New System.Drawing.Point(72, 8)
+        Me.cmdStop.Name = "cmdStop"
+        Me.cmdStop.Size = New System.Drawing.Size(56, 23)
+        Me.cmdStop.TabIndex = 9
+        Me.cmdStop.Text = "Stop"
         '
         'cmdReset
         '
@@ -208,7 +208,7 @@ Partial Class frmMain
         Me.Controls.Add(Me.TrackBar1)
         Me.Controls.Add(Me.lblTime)
         Me.Controls.Add(Me.cmdReset)
-        Me.Controls.Add(Me.cmdStopt)
+        Me.Controls.Add(Me.cmdStop)
         Me.Controls.Add(Me.cmdStart)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.Fixed3D
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)

@@ -58,7 +58,7 @@ Public Class frmMain
         lblTime.Text = hours & ":" & minutes & ":" & seconds & ":" & tenths
     End Sub
 
-    Private Sub cmdStopt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdStopt.Click
+    Private Sub cmdStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdStop.Click
         Timer1.Enabled = False
     End Sub
 

@@ -47,7 +47,7 @@ Public Class FormTests
         Assert.Equal("0:1:0:0", frm.lblTime.Text)
         Tick(35400)
         Assert.Equal("1:0:0:0", frm.lblTime.Text)
-        frm.cmdStopt.PerformClick()
+        frm.cmdStop.PerformClick()
         Assert.False(frm.Timer1.Enabled)
 
         frm.cmdStart.PerformClick()
